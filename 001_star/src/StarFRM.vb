@@ -167,12 +167,6 @@ Public Class StarFRM
     Private Sub SetMapUriFullPath(tb As TextBox, fullPath As String, settingKey As String)
         fullPath = If(fullPath, "").Trim()
         tb.Tag = fullPath
-        Select Case settingKey
-            Case "Map1"
-                My.Settings.Map1 = fullPath
-            Case "Map2"
-                My.Settings.Map2 = fullPath
-        End Select
         ToolTip1.SetToolTip(tb, fullPath)
         ' The flag stops MapUri_Resize from re-running this while Text is being set.
         _mapUriUpdatingDisplay = True
@@ -186,6 +180,14 @@ Public Class StarFRM
         Finally
             _mapUriUpdatingDisplay = False
         End Try
+        ' The setting is written after the box, as Mono's DataBindings.Clear leaves the designer
+        ' binding writing the box's text into it.
+        Select Case settingKey
+            Case "Map1"
+                My.Settings.Map1 = fullPath
+            Case "Map2"
+                My.Settings.Map2 = fullPath
+        End Select
     End Sub
 
     Private Sub RestoreMapUriForEdit(tb As TextBox)
@@ -471,7 +473,7 @@ Public Class StarFRM
 
         Dim ofd As New OpenFileDialog
         With ofd
-            .InitialDirectory = map1.ToString()
+            .InitialDirectory = If(map1 = "", "", Path.GetDirectoryName(map1))
             .Title = "Select the main map file"
             .Filter = "Map files|*.map"
         End With
@@ -639,7 +641,7 @@ Public Class StarFRM
 
         Dim ofd As New OpenFileDialog
         With ofd
-            .InitialDirectory = map2.ToString()
+            .InitialDirectory = If(map2 = "", "", Path.GetDirectoryName(map2))
             .Title = "Select the secondary map file"
             .Filter = "Map files|*.map"
         End With

@@ -509,9 +509,9 @@ Public Class MainFrm
     Private Sub NumericUpDown1_ValueChanged(sender As System.Object, e As EventArgs) Handles NumericUpDown1.ValueChanged
         If Not loading Then
             Timer1.Stop()
-            ' The setting holds seconds (1 to 15) and the timer milliseconds. For example, 5 gives
-            ' 5000.
-            Timer1.Interval = Convert.ToInt32(My.Settings.updateRate) * 1000
+            ' The control holds seconds (1 to 15) and the timer milliseconds. For example, 5 gives
+            ' 5000. The setting is bound to the control but only follows it after this handler.
+            Timer1.Interval = Convert.ToInt32(NumericUpDown1.Value) * 1000
             Timer1.Start()
         End If
     End Sub
@@ -552,13 +552,18 @@ Public Class MainFrm
         Try
             My.Settings.vSpdUseMs = useMs
 
-            ' Each value is converted from the stored setting, then the clamped control value is
-            ' written back, so the settings stay inside the new range.
-            SetVspeedValue(vSpd, ConvertVspeedForUnitToggle(Convert.ToDouble(My.Settings.vSpd), useMs))
+            ' Each value is read from the stored setting before the new limits clamp the control,
+            ' converted, then the clamped control value is written back, so the settings stay
+            ' inside the new range.
+            Dim speeds As Double() = {Convert.ToDouble(My.Settings.vSpd), Convert.ToDouble(My.Settings.minVspd), Convert.ToDouble(My.Settings.maxVspd)}
+            ApplyVspeedNumericLimits(vSpd, useMs)
+            ApplyVspeedNumericLimits(minVspd, useMs)
+            ApplyVspeedNumericLimits(maxVspd, useMs)
+            SetVspeedValue(vSpd, ConvertVspeedForUnitToggle(speeds(0), useMs))
             My.Settings.vSpd = vSpd.Value
-            SetVspeedValue(minVspd, ConvertVspeedForUnitToggle(Convert.ToDouble(My.Settings.minVspd), useMs))
+            SetVspeedValue(minVspd, ConvertVspeedForUnitToggle(speeds(1), useMs))
             My.Settings.minVspd = minVspd.Value
-            SetVspeedValue(maxVspd, ConvertVspeedForUnitToggle(Convert.ToDouble(My.Settings.maxVspd), useMs))
+            SetVspeedValue(maxVspd, ConvertVspeedForUnitToggle(speeds(2), useMs))
             My.Settings.maxVspd = maxVspd.Value
 
             ' Presets that do not parse as numbers are left as they are.
@@ -652,6 +657,26 @@ Public Class MainFrm
             End If
         Catch ex As Exception
         End Try
+    End Sub
+
+    Private Sub checkRego()
+        ' Stays 4 when RegoStatus throws, which shows "Not approved for use". Only status 1 shows
+        ' the controls.
+        Dim status As Integer = 4
+        Try
+            status = OTPP.Class1.RegoStatus(OT_user, ext2)
+        Catch ex As Exception
+        End Try
+        Select Case status
+            Case 1
+                TLP1.Visible = True
+                Notes.Visible = False
+            Case 2, 3, 4
+                TLP1.Visible = False
+                TLP2.Visible = False
+                Notes.Visible = True
+                Notes.Text = If(status = 2, "Limited use expired", If(status = 3, "ProPack subscription required", "Not approved for use"))
+        End Select
     End Sub
 
     Private Sub checkPP()

@@ -58,6 +58,16 @@ Module MathsExt
         plotBuilder.Append(dStr).Append(","c).Append(lStr).Append(","c).Append(brk).Append(","c).Append(altStr).AppendLine()
     End Sub
 
+    ''' <summary>
+    ''' Adds a closed circle of that many steps round the point, radius in km, through writePlot.
+    ''' </summary>
+    Public Sub drawCircle(ByVal points As Integer, ByVal lat As Double, ByVal lon As Double, ByVal radius As Double)
+        For i As Integer = 0 To points
+            Dim a As Double = 2 * Math.PI * i / points
+            writePlot(lat + Math.Cos(a) * radius * _latScale, lon + Math.Sin(a) * radius * _lonScale, If(i = 0, 1, 0), -777)
+        Next
+    End Sub
+
     Public Function GetPlotFileText() As String
         If plotBuilder Is Nothing Then
             Return If(plotStr, String.Empty)
