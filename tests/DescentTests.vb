@@ -227,19 +227,7 @@ Public Class DescentTests
     <Fact>
     Sub AboutOpensTheReadmeInNotepad()
         OpenWithProPack()
-        Dim readme As String = Path.Combine(Application.StartupPath, "Extensions", "Descent Readme.txt")
-        f.ToolStripMenuItem1.PerformClick()
-        Pump(1500)
-        Assert.True(CloseNotepad("Descent Readme.txt"))
-        IO.File.Move(readme, readme & ".away")
-        Try
-            Dim said As String = Nothing
-            OnDialog(Sub(d) said = Dismiss(d))
-            f.ToolStripMenuItem1.PerformClick()
-            Assert.Equal("Sorry, the Descent Readme.txt file is not available", said)
-        Finally
-            IO.File.Move(readme & ".away", readme)
-        End Try
+        AboutOpensTheReadme(f.ToolStripMenuItem1, "Descent Readme.txt")
     End Sub
 
     <Fact>

@@ -23,9 +23,11 @@ Module Host
         For Each t In New Integer() {40, 41, 45}
             OziDotNet.oziClearTrack(t)
         Next
-        While OziDotNet.oziGetWpNumberFromName(Main._WptName) > 0
-            OziDotNet.oziDeleteWpByName(Main._WptName)
-        End While
+        Dim waypoints As String = Path.GetTempFileName()
+        OziDotNet.oziSaveWPfile(waypoints)
+        For Each line In IO.File.ReadAllLines(waypoints).Skip(4)
+            OziDotNet.oziDeleteWpByName(line.Split(","c)(1))
+        Next
     End Sub
 
     ''' <summary>Runs the message loop for that long, so timers and handlers run.</summary>
@@ -87,6 +89,25 @@ Module Host
         d.Close()
         Return CStr(GetField(d, "msgbox_text"))
     End Function
+
+    ''' <summary>
+    ''' About opens the readme from Extensions in the Notepad stand-in, or says it is missing.
+    ''' </summary>
+    Sub AboutOpensTheReadme(about As ToolStripItem, name As String)
+        Dim readme As String = Path.Combine(Application.StartupPath, "Extensions", name)
+        about.PerformClick()
+        Pump(1500)
+        Assert.True(CloseNotepad(name))
+        IO.File.Move(readme, readme & ".away")
+        Try
+            Dim said As String = Nothing
+            OnDialog(Sub(d) said = Dismiss(d))
+            about.PerformClick()
+            Assert.Equal("Sorry, the " & name & " file is not available", said)
+        Finally
+            IO.File.Move(readme & ".away", readme)
+        End Try
+    End Sub
 
     ''' <summary>Ends the Notepad stand-ins showing that file and tells whether there was one.</summary>
     Function CloseNotepad(file As String) As Boolean

@@ -36,7 +36,11 @@ Public Class StarTests
         f.Notes.Visible = False
     End Sub
 
+    ''' <summary>Approves, with the host navigating to a goal 100 m high.</summary>
     Private Sub Navigate()
+        Approve()
+        Main._WptName = "NOWHERE"
+        Main._WptElev = 100
         Main._Nav = True
         Main._Altitude = 500
         Main._Dist = 300
@@ -78,9 +82,6 @@ Public Class StarTests
 
     <Fact>
     Sub LiveFiguresForTheGoal()
-        Main._WptName = "NOWHERE"
-        Main._WptElev = 100
-        Approve()
         Navigate()
         f.settingsBTN.PerformClick()
         Pump(250)
@@ -98,9 +99,6 @@ Public Class StarTests
 
     <Fact>
     Sub GoalElevationTypedInFeetOrMetresOrFallsBack()
-        Main._WptName = "NOWHERE"
-        Main._WptElev = 100
-        Approve()
         Navigate()
         f.settingsBTN.PerformClick()
         f.aUnits.Checked = True
@@ -118,9 +116,7 @@ Public Class StarTests
 
     <Fact>
     Sub FiguresNeedApprovalGpsAndGoal()
-        Main._WptName = "NOWHERE"
         For Each gap As Action In {Sub() SetField(f, "registered", False), Sub() Main.OEfound = False, Sub() Main._Nav = False}
-            Approve()
             Navigate()
             Main.OEfound = True
             Pump(250)
@@ -136,9 +132,6 @@ Public Class StarTests
 
     <Fact>
     Sub RateIsKeptOnEveryTenthTick()
-        Main._WptName = "NOWHERE"
-        Main._WptElev = 100
-        Approve()
         Navigate()
         Pump(250)
         Main.timer1Count = 20
@@ -280,18 +273,6 @@ Public Class StarTests
 
     <Fact>
     Sub AboutOpensTheReadmeInNotepad()
-        Dim readme As String = Path.Combine(Application.StartupPath, "Extensions", "3D Star Readme.txt")
-        f.ToolStripMenuItem1.PerformClick()
-        Pump(1500)
-        Assert.True(CloseNotepad("3D Star Readme.txt"))
-        IO.File.Move(readme, readme & ".away")
-        Try
-            Dim said As String = Nothing
-            OnDialog(Sub(d) said = Dismiss(d))
-            f.ToolStripMenuItem1.PerformClick()
-            Assert.Equal("Sorry, the 3D Star Readme.txt file is not available", said)
-        Finally
-            IO.File.Move(readme & ".away", readme)
-        End Try
+        AboutOpensTheReadme(f.ToolStripMenuItem1, "3D Star Readme.txt")
     End Sub
 End Class
