@@ -20,8 +20,6 @@ Public Module OziDotNet
     Friend ReadOnly waypoints As New List(Of Waypoint)
     Private mapPath As String = ""
     Private mapPathCopy As IntPtr
-    Private objectClick As ObjectClickCallback
-    Private mapClick As MapSingleClickCallback
     ''' <summary>Where the map was last centred.</summary>
     Public centredLat, centredLon As Double
 
@@ -131,19 +129,16 @@ Public Module OziDotNet
         Return 0
     End Function
 
+    ' There is no map window to click, so the click hooks never call back.
     Public Sub oziObjectClickON(callback As ObjectClickCallback)
-        objectClick = callback
     End Sub
 
     Public Sub oziObjectClickOFF()
-        objectClick = Nothing
     End Sub
 
     Public Sub oziMapSingleClickON(callback As MapSingleClickCallback)
-        mapClick = callback
     End Sub
 
     Public Sub oziMapSingleClickOFF()
-        mapClick = Nothing
     End Sub
 End Module
