@@ -163,6 +163,14 @@ Public Class DescentTests
         Assert.Equal(1000D, f.vSpd.Value)
         Assert.Equal({"300", "fast", "800"}, {Settings.Default.PS1, Settings.Default.PS2, Settings.Default.PS3})
         Assert.Equal("Min vSpd (ft/min)", f.Label5.Text)
+        f.PS3.Text = "650"
+        Assert.Equal("650", f.Button1.Text)
+        f.Button1.PerformClick()
+        Assert.Equal(650D, f.vSpd.Value)
+        f.vSpdUnitMs.Checked = True
+        Assert.Equal({"1.5", "1.5"}, {f.Button3.Text, f.PS1.Text})
+        f.Button3.PerformClick()
+        Assert.Equal(1.5D, f.vSpd.Value)
     End Sub
 
     <Fact>

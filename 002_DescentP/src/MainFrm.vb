@@ -74,6 +74,7 @@ Public Class MainFrm
         End If
 
         taColour.Text = My.Settings.trackWidth.ToString
+        AddHandler My.Settings.PropertyChanged, AddressOf Settings_PropertyChanged
 
         getData()
         loading = False
@@ -88,6 +89,7 @@ Public Class MainFrm
 
     Private Sub Form_Closing(sender As Object, e As EventArgs) Handles MyBase.FormClosing
         hsh.Remove("DescentP")
+        RemoveHandler My.Settings.PropertyChanged, AddressOf Settings_PropertyChanged
         ' Timers stop before the track is cleared so a pending tick cannot redraw it.
         If _locationSaveDebounce IsNot Nothing Then _locationSaveDebounce.Stop()
         Timer1.Stop()
@@ -132,6 +134,15 @@ Public Class MainFrm
 
         End Try
         loading = False
+    End Sub
+
+    Private Sub Settings_PropertyChanged(sender As Object, e As PropertyChangedEventArgs)
+        ' Mono's bindings miss My.Settings' change notice, so the presets re-read theirs, but not a box being typed in.
+        For Each c As Control In {Button1, Button2, Button3, PS1, PS2, PS3}
+            For Each b As Binding In c.DataBindings
+                If b.BindingMemberInfo.BindingField = e.PropertyName AndAlso Not c.Focused Then b.ReadValue()
+            Next
+        Next
     End Sub
 
     Private Sub OnOffBTN2_CheckedChanged(sender As Object, e As EventArgs) Handles OnOffBTN2.CheckedChanged
