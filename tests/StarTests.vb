@@ -221,6 +221,14 @@ Public Class StarTests
         OziDotNet.oziLoadMap(MapFile("three.map"))
         f.MapBtn.PerformClick()
         Assert.Equal(MapFile("one.map"), LoadedMap())
+        ' A box showing its path shortened in the middle still switches to, and keeps, the full path.
+        Dim shortened As String = Path.Combine(Path.GetPathRoot(maps), "...", "two.map")
+        f.Map2URI.Text = shortened
+        f.MapBtn.PerformClick()
+        Assert.Equal(MapFile("two.map"), LoadedMap())
+        f.Map2URI.Text = shortened
+        f.Map2URI.Width += 10
+        Assert.Equal(MapFile("two.map"), Settings.Default.Map2)
     End Sub
 
     <Fact>

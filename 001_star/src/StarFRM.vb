@@ -69,9 +69,9 @@ Public Class StarFRM
 
     Private ReadOnly osk As String = "C:\Windows\System32\osk.exe"
     <DllImport("shlwapi.dll", CharSet:=CharSet.Auto)> _
-    Private Shared Function PathCompactPath(hWnd As IntPtr, _
+    Private Shared Function PathCompactPath(hDC As IntPtr, _
                                             pszPath As System.Text.StringBuilder, _
-                                            cchMax As UInteger) As Boolean
+                                            dx As UInteger) As Boolean
     End Function
     Public Declare Function Wow64DisableWow64FsRedirection Lib "kernel32" (ByRef _
        oldvalue As Long) As Boolean
@@ -109,12 +109,12 @@ Public Class StarFRM
     End Sub
 
     ''' <summary>
-    ''' Full path lookup in order: typed text, then Tag, then the setting. Text starting with "..."
-    ''' is the display form from FormatMapUriDisplay and is never taken as a path.
+    ''' Full path lookup in order: typed text, then Tag, then the setting. Text holding "..." is the
+    ''' display form from FormatMapUriDisplay and is never taken as a path.
     ''' </summary>
     Private Function GetMapUriFullPath(tb As TextBox, settingFallback As String) As String
         Dim txt = tb.Text.Trim()
-        If txt.Length > 0 AndAlso Not txt.StartsWith("...") Then
+        If txt.Length > 0 AndAlso Not txt.Contains("...") Then
             Return txt
         End If
         If tb.Tag IsNot Nothing Then
@@ -143,9 +143,9 @@ Public Class StarFRM
                 ' The buffer holds at least 260 characters because PathCompactPath writes into it
                 ' in place.
                 Dim sb As New System.Text.StringBuilder(fullPath, Math.Max(fullPath.Length + 1, 260))
-                ' A 250 px wide box gives 41; never less than 8.
-                Dim maxChars As UInteger = CUInt(Math.Max(8, textBox.ClientSize.Width \ 6))
-                If PathCompactPath(textBox.Handle, sb, maxChars) Then
+                ' The width is in pixels. With no device context the screen's font measures the text.
+                Dim maxWidth As UInteger = CUInt(textBox.ClientSize.Width)
+                If PathCompactPath(IntPtr.Zero, sb, maxWidth) Then
                     Dim compacted = sb.ToString()
                     If Not String.IsNullOrEmpty(compacted) Then
                         Return compacted
@@ -467,7 +467,7 @@ Public Class StarFRM
         Dim pdetails As IntPtr
         Dim oziresult As Integer
         oziresult = oziGetMapFilePath(pdetails)
-        pStr = Marshal.PtrToStringAnsi(pdetails)
+        pStr = If(oziresult > 0, Marshal.PtrToStringAnsi(pdetails), "")
         map1 = pStr
         Debug.WriteLine("map detaisl: " & map1)
 
@@ -635,7 +635,7 @@ Public Class StarFRM
         Dim pdetails As IntPtr
         Dim oziresult As Integer
         oziresult = oziGetMapFilePath(pdetails)
-        pStr = Marshal.PtrToStringAnsi(pdetails)
+        pStr = If(oziresult > 0, Marshal.PtrToStringAnsi(pdetails), "")
         map2 = pStr
         Debug.WriteLine("map detaisl: " & map2)
 
