@@ -223,7 +223,7 @@ Public Class StarFRM
         End Try
     End Function
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Fixes "." as the decimal separator for the CDbl calls on settings text and waypoint
         ' fields.
         Thread.CurrentThread.CurrentCulture = New CultureInfo("En", True)
@@ -255,7 +255,7 @@ Public Class StarFRM
         CheckOTPP()
 
     End Sub
-    Private Sub Winds_Closing(sender As Object, e As EventArgs) Handles Me.FormClosing
+    Private Sub Form_Closing(sender As Object, e As EventArgs) Handles Me.FormClosing
         Main.hsh.Remove("3D Star")
         ''''' Location
         My.Settings.LP_Locn = Me.Location
@@ -447,21 +447,21 @@ Public Class StarFRM
     Private Sub Label9_Click(sender As Object, e As EventArgs)
 
     End Sub
-    Private Sub Button2_Click_1(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         If Nosk.Visible = False Then
             Nosk.Visible = True
         Else
             Nosk.Visible = False
         End If
     End Sub
-    Private Sub ClearBtn_Click_2(sender As Object, e As EventArgs) Handles ClearBtn.Click
+    Private Sub ClearBtn_Click(sender As Object, e As EventArgs) Handles ClearBtn.Click
 
         oziClearTrack(T45)
         oziRefreshMap()
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Map1Button.Click
+    Private Sub Map1Button_Click(sender As Object, e As EventArgs) Handles Map1Button.Click
 
         Dim pStr As String
         Dim pdetails As IntPtr
@@ -488,7 +488,7 @@ Public Class StarFRM
         oziCenterMapAtPosition(_Lat, _Lon)
     End Sub
 
-    Private Sub MapBtn_Click_1(sender As Object, e As EventArgs) Handles MapBtn.Click
+    Private Sub MapBtn_Click(sender As Object, e As EventArgs) Handles MapBtn.Click
 
         ' Reload map1 and map2 from the boxes, since the map buttons overwrite them with the
         ' current map path.
@@ -527,7 +527,7 @@ Public Class StarFRM
 
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles Osk9.Click, Osk8.Click, Osk7.Click, Osk6.Click, Osk5.Click, Osk4.Click, Osk3.Click, Osk2.Click, Osk1.Click, Osk0.Click
+    Private Sub Osk_Click(sender As Object, e As EventArgs) Handles Osk9.Click, Osk8.Click, Osk7.Click, Osk6.Click, Osk5.Click, Osk4.Click, Osk3.Click, Osk2.Click, Osk1.Click, Osk0.Click
         ' The digit comes from the button name, so the Osk0 to Osk9 names must stay as they are.
         wpElevation.Text = wpElevation.Text & Replace(sender.name, "Osk", Nothing)
     End Sub
@@ -709,7 +709,7 @@ Public Class StarFRM
         If foundIndex >= 0 Then
             Debug.WriteLine("Found value at index {0}", foundIndex)
 
-            ' CDbl parses with the "En" culture set in Form1_Load, so a "." decimal separator is
+            ' CDbl parses with the "En" culture set in Form_Load, so a "." decimal separator is
             ' expected.
             lat = CDbl(wptList(foundIndex + 1))
             lon = CDbl(wptList(foundIndex + 2))

@@ -149,7 +149,7 @@ Public Class MainFrm
         getData()
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button2.Click, Button3.Click
+    Private Sub PresetButton_Click(sender As Object, e As EventArgs) Handles Button1.Click, Button2.Click, Button3.Click
         Dim presetVspd As Double
         ' Shared by all three preset buttons. The text is parsed with the invariant culture, and a
         ' non-numeric preset does nothing.

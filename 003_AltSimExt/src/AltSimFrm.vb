@@ -47,7 +47,7 @@ Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.Culture
     Me.Hide()
   End Sub
 
-  Private Sub CheckBox1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles startStop.CheckedChanged
+  Private Sub startStop_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles startStop.CheckedChanged
     If sender.Checked = True Then
       simAlt = alt1x.Value
       Label2.Text = alt1x.Value
@@ -103,7 +103,7 @@ Threading.Thread.CurrentThread.CurrentCulture = New System.Globalization.Culture
     simAlt = alt1x.Value
   End Sub
 
-  Private Sub TrackBar1_Scroll(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged
+  Private Sub TrackBar1_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TrackBar1.ValueChanged
     Dim tv As Object
     tv = sender.value
     ' Mod keeps the sign, so this rounds toward zero to a multiple of 50: -1234 becomes -1200.
