@@ -231,8 +231,7 @@ Public Class StarFRM
         Timer1.Start()
         Me.TopMost = True
         ''''''''' Locations
-        Dim l As Point = My.Settings.LP_Locn
-        Me.Location = l
+        Me.Location = My.Settings.LP_Locn
         Resultval.BackColor = Color.Plum
         Rlbl.BackColor = Color.DarkSeaGreen
 
@@ -269,7 +268,6 @@ Public Class StarFRM
 
     Private Sub FormUpdate() Handles Timer1.Tick
 
-        Dim tcount As Integer
         Dim gv As Double
         Dim sv As String
 
@@ -285,12 +283,11 @@ Public Class StarFRM
             ClearScreen()
             Exit Sub
         End If
-        tcount = timer1Count
 
         Elev = _WptElev
 
         '''''''' Ensure Wpt details are available
-        If tcount Mod 20 <> 0 Then WptLocation()
+        If timer1Count Mod 20 <> 0 Then WptLocation()
 
 
         '''''''' Get Goals
@@ -315,7 +312,7 @@ Public Class StarFRM
         If My.Settings.WptElevation <> "" Then
             _GoalMSL = CDbl(My.Settings.WptElevation)
             If Not My.Settings.eUnits Then
-                _GoalMSL = CDbl(f2m(My.Settings.WptElevation))
+                _GoalMSL = f2m(My.Settings.WptElevation)
             End If
         Else
             _GoalMSL = Elev
@@ -328,7 +325,7 @@ Public Class StarFRM
 
         ' The sign is tested after rounding, so a height difference under 0.5 shows 0 with the up
         ' arrow.
-        sloperes = CDbl(Math.Round(deltaG, 0))
+        sloperes = Math.Round(deltaG, 0)
         If Not My.Settings.aUnits Then ''''' Feet units
             If sloperes > 0 Then
                 arrow2.Image = My.Resources.down_30
@@ -422,8 +419,7 @@ Public Class StarFRM
     ''' </summary>
     Private Sub ROD()
         A = _Track - _Bearing
-        Dim c As Double = _Dist
-        B2 = ((Math.Cos(degtorad(A))) * c)
+        B2 = ((Math.Cos(degtorad(A))) * _Dist)
 
         Dim v As Double = kph2ms(_Speed)
 
@@ -463,12 +459,10 @@ Public Class StarFRM
 
     Private Sub Map1Button_Click(sender As Object, e As EventArgs) Handles Map1Button.Click
 
-        Dim pStr As String
         Dim pdetails As IntPtr
         Dim oziresult As Integer
         oziresult = oziGetMapFilePath(pdetails)
-        pStr = If(oziresult > 0, Marshal.PtrToStringAnsi(pdetails), "")
-        map1 = pStr
+        map1 = If(oziresult > 0, Marshal.PtrToStringAnsi(pdetails), "")
         Debug.WriteLine("map detaisl: " & map1)
 
         Dim ofd As New OpenFileDialog
@@ -631,12 +625,10 @@ Public Class StarFRM
 
     Private Sub Map2Button_Click(sender As Object, e As EventArgs) Handles Map2Button.Click
 
-        Dim pStr As String
         Dim pdetails As IntPtr
         Dim oziresult As Integer
         oziresult = oziGetMapFilePath(pdetails)
-        pStr = If(oziresult > 0, Marshal.PtrToStringAnsi(pdetails), "")
-        map2 = pStr
+        map2 = If(oziresult > 0, Marshal.PtrToStringAnsi(pdetails), "")
         Debug.WriteLine("map detaisl: " & map2)
 
         Dim ofd As New OpenFileDialog
@@ -762,8 +754,7 @@ Public Class StarFRM
         Calibration(lat, lon)
         PrepPlot("3D Star.plt", 1, ColourToRGB(Color.Red.ToArgb))
         ''''''' Delete existing
-        Dim T As Integer = T45
-        oziClearTrack(T)
+        oziClearTrack(T45)
         ' Three concentric rings. The designer tooltip and label call them 5, 10 & 15m, so keep
         ' those texts in step with these values.
         drawCircle(180, lat, lon, 0.005)
@@ -774,8 +765,8 @@ Public Class StarFRM
             sw.WriteLine(plotStr)
         End Using
 
-        Debug.WriteLine("Loading into track : " & T)
-        oziLoadTrackFile(T, appData & "3dStar.plt")
+        Debug.WriteLine("Loading into track : " & T45)
+        oziLoadTrackFile(T45, appData & "3dStar.plt")
         File.Delete(appData & "3dStar.plt")
         oziRefreshMap()
 
@@ -816,19 +807,16 @@ Public Class StarFRM
                 currentRow = MyReader.ReadFields()
                 If curRCount > 4 Then
                     Dim currentField As String
-                    Dim t As String
                     Dim ColCount As Integer = 0
 
                     For Each currentField In currentRow
 
-                        t = currentField
-
                         ColCount = ColCount + 1
-                        If ColCount = 1 Then wptList.Add(t)
-                        If ColCount = 2 Then wptList.Add(t)
-                        If ColCount = 3 Then wptList.Add(t)
-                        If ColCount = 4 Then wptList.Add(t)
-                        If ColCount = 15 Then wptList.Add(t)
+                        If ColCount = 1 Then wptList.Add(currentField)
+                        If ColCount = 2 Then wptList.Add(currentField)
+                        If ColCount = 3 Then wptList.Add(currentField)
+                        If ColCount = 4 Then wptList.Add(currentField)
+                        If ColCount = 15 Then wptList.Add(currentField)
                         If ColCount = 19 Then Exit For
                     Next
                 End If
