@@ -65,8 +65,7 @@ Public Class MainFrm
         Thread.CurrentThread.CurrentCulture = New CultureInfo("En", True)
         Me.TopMost = True
 
-        Dim loc As System.Drawing.Point = My.Settings.LP_Locn
-        Me.Location = loc
+        Me.Location = My.Settings.LP_Locn
 
         ' Registers the form under "DescentP" once; Form_Closing removes the key.
         If Not hsh.ContainsKey("DescentP") Then
@@ -281,7 +280,6 @@ Public Class MainFrm
     Private Sub drawDesc(vSpeed As Double, mRad As Integer)
         Dim pLength, pLength2 As Double
         Dim lastA As Double = 0
-        Dim timeD, sumTime As Double
         Dim sumX As Double = 0
         Dim sumY As Double = 0
         Dim pLat, pLon As Double
@@ -345,7 +343,6 @@ Public Class MainFrm
     Private Sub drawClimb(vSpeed As Double, mRad As Integer)
         Dim pLength, pLength2 As Double
         Dim lastA As Double = 0
-        Dim timeD, sumTime As Double
         Dim sumX As Double = 0
         Dim sumY As Double = 0
         Dim pLat, pLon As Double

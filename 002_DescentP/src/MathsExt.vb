@@ -81,10 +81,9 @@ Module MathsExt
     Public Sub Calibration(lat As Double, lon As Double, ByRef UTMzone As String,
                            easting As Double, northing As Double)
         ' These locals hide the module fields d1 and d2, which this routine leaves unchanged.
-        Dim latIn, lonIn, d1, d2, easI, northI As Double, UTMzoneX, NS As String
-        latIn = lat : lonIn = lon : UTMzoneX = UTMzone.ToString : easI = easting : northI = northing
+        Dim d1, d2 As Double, NS As String
         ' A latitude of exactly 0 is given "S".
-        If latIn > 0 Then
+        If lat > 0 Then
             NS = "N"
         Else
             NS = "S"
@@ -93,23 +92,22 @@ Module MathsExt
         Dim oldLat, oldLong, armOverride, cl, rf, fe, ff, latd, old As Double
         Dim datum As String = ""
         Call oziGetMapDatum(datum, 0)
-        Dim mapDatum As String = datum
         ' mid point
-        Call oziConvertGrid2LL(1, UTMzone, NS, easI, northI + 5000.0R, mapDatum, latd, oldLong, armOverride, cl, rf, fe, ff, old, oldLat)
+        Call oziConvertGrid2LL(1, UTMzone, NS, easting, northing + 5000.0R, datum, latd, oldLong, armOverride, cl, rf, fe, ff, old, oldLat)
         d2 = latd
-        _latScale = CDbl(CStr((latIn - d2) / 5))
-        Call oziConvertGrid2LL(1, UTMzone, NS, easI + 5000.0R, northI, mapDatum, latd, oldLong, armOverride, cl, rf, fe, ff, old, oldLat)
+        _latScale = CDbl(CStr((lat - d2) / 5))
+        Call oziConvertGrid2LL(1, UTMzone, NS, easting + 5000.0R, northing, datum, latd, oldLong, armOverride, cl, rf, fe, ff, old, oldLat)
         d1 = oldLong
-        _lonScale = CDbl(CStr((lonIn - d1) / 5))
+        _lonScale = CDbl(CStr((lon - d1) / 5))
 
         ' set as known
         mapKnown = True
         mapZone = UTMzone
         mapNS = NS
-        mapEasting = easI
-        mapNorthing = northI
-        mapLat = latIn
-        mapLon = lonIn
+        mapEasting = easting
+        mapNorthing = northing
+        mapLat = lat
+        mapLon = lon
         ' track location
         Call oziRefreshMap()
     End Sub
