@@ -20,7 +20,7 @@ Module Host
         Main._Nav = False
         Main.timer1Count = 1
         Main.flightwindsData.Clear()
-        For Each t In New Integer() {40, 41, 45}
+        For Each t In New Integer() {Main.T40, Main.T41, Main.T45}
             OziDotNet.oziClearTrack(t)
         Next
         Dim waypoints As String = Path.GetTempFileName()
