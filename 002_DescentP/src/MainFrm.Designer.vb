@@ -25,7 +25,7 @@ Partial Class MainFrm
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(MainFrm))
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.HideCalcsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShowWindsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.cAltTB = New System.Windows.Forms.TextBox()
@@ -107,17 +107,17 @@ Partial Class MainFrm
         '
         Me.ContextMenuStrip1.Font = New System.Drawing.Font("Segoe UI", 12.0!)
         Me.ContextMenuStrip1.ImageScalingSize = New System.Drawing.Size(24, 24)
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HideCalcsToolStripMenuItem, Me.ToolStripMenuItem1})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowWindsToolStripMenuItem, Me.ToolStripMenuItem1})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(220, 80)
         '
-        'HideCalcsToolStripMenuItem
+        'ShowWindsToolStripMenuItem
         '
-        Me.HideCalcsToolStripMenuItem.CheckOnClick = True
-        Me.HideCalcsToolStripMenuItem.Name = "HideCalcsToolStripMenuItem"
-        Me.HideCalcsToolStripMenuItem.Size = New System.Drawing.Size(219, 38)
-        Me.HideCalcsToolStripMenuItem.Text = "Show Winds"
-        Me.HideCalcsToolStripMenuItem.Visible = False
+        Me.ShowWindsToolStripMenuItem.CheckOnClick = True
+        Me.ShowWindsToolStripMenuItem.Name = "ShowWindsToolStripMenuItem"
+        Me.ShowWindsToolStripMenuItem.Size = New System.Drawing.Size(219, 38)
+        Me.ShowWindsToolStripMenuItem.Text = "Show Winds"
+        Me.ShowWindsToolStripMenuItem.Visible = False
         '
         'ToolStripMenuItem1
         '
@@ -1185,7 +1185,7 @@ Partial Class MainFrm
     Friend WithEvents cAltTB As TextBox
     Friend WithEvents Label4 As Label
     Friend WithEvents tAltTB As TextBox
-    Friend WithEvents HideCalcsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ShowWindsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents pointsTxt As TextBox
     Friend WithEvents Label6 As Label
     Friend WithEvents taColour As Label

@@ -465,8 +465,8 @@ Public Class MainFrm
         End If
     End Sub
 
-    Private Sub HideCalcsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles HideCalcsToolStripMenuItem.Click
-        If HideCalcsToolStripMenuItem.Checked Then
+    Private Sub ShowWindsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ShowWindsToolStripMenuItem.Click
+        If ShowWindsToolStripMenuItem.Checked Then
             DGV1.Visible = True
         Else
             DGV1.Visible = False
